@@ -117,7 +117,6 @@ Public Class ClsDBMsSql
 
 
     Public Function _Not_Active_Yet_LoadSql2DataGridView(ByRef DataGridView As DataGridView) As Boolean
-        Dim Cmd As New SqlClient.SqlCommand
         Dim rd As SqlClient.SqlDataReader = Nothing
         Try
             Cmd.CommandText = "select TaskName as [Task],Interval from dbo.FYMon_Tasks order by TaskName"
@@ -132,13 +131,10 @@ Public Class ClsDBMsSql
                 While True
                     rd.Read()
                     RowCaption = rd(0)
-                    DataGridView.Rows.Add()
+                    row = DataGridView.Rows.Add()
                     For i = 0 To DataGridView.ColumnCount - 1
-                        ' row must match the index Rows.Add created, so the grid is expected to
-                        ' start with no data rows.
                         DataGridView(i, row).Value = rd(i)
                     Next
-                    row += 1
                 End While
 
             Catch
