@@ -16,6 +16,11 @@ Public Class ManageLinksTests
         Return adapter
     End Function
 
+    ''' <summary>Stores a link through the program's table adapter; its time is ten times its order.</summary>
+    Private Shared Sub Link(adapter As DBDSTableAdapters.ReportsTableAdapter, name As String, order As Integer)
+        adapter.Insert(name, $"http://{name.ToLower()}.example", order * 10, Nothing, Nothing, Nothing, Nothing, Nothing, order)
+    End Sub
+
     ''' <summary>Each stored link as "name address time order", in [Order].</summary>
     Private Shared Function Stored() As String()
         Return (From r In New DBDSTableAdapters.ReportsTableAdapter().GetAllReportsData()
@@ -64,32 +69,32 @@ Public Class ManageLinksTests
     <Fact>
     Public Sub ListsEveryLinkInOrder()
         Dim adapter = NewDatabase()
-        adapter.Insert("Second", "http://b.example", 20, Nothing, Nothing, Nothing, Nothing, Nothing, 2)
-        adapter.Insert("First", "http://a.example", 10, Nothing, Nothing, Nothing, Nothing, Nothing, 1)
+        Link(adapter, "Second", 2)
+        Link(adapter, "First", 1)
         Using form As New ManageLinks
             form.Show()
-            Assert.Equal({"First http://a.example 10 1", "Second http://b.example 20 2"}, Listed(form))
+            Assert.Equal({"First http://first.example 10 1", "Second http://second.example 20 2"}, Listed(form))
         End Using
     End Sub
 
     <Fact>
     Public Sub AddNewStoresTheLinkAndReloadsTheList()
         Dim adapter = NewDatabase()
-        adapter.Insert("First", "http://a.example", 10, Nothing, Nothing, Nothing, Nothing, Nothing, 1)
-        adapter.Insert("Third", "http://c.example", 30, Nothing, Nothing, Nothing, Nothing, Nothing, 3)
+        Link(adapter, "First", 1)
+        Link(adapter, "Third", 3)
         Using form As New ManageLinks
             form.Show()
             Dim title As String = Nothing, shown As String() = Nothing
             InDialog(Sub(dialog)
                          title = dialog.Text
                          shown = Fields(dialog, Function(box) box.Text)
-                         Fill(dialog, "Second", "http://b.example", "20", "2")
+                         Fill(dialog, "Second", "http://second.example", "20", "2")
                          Click(dialog, "bindingNavigatorAddNewItemSave")
                      End Sub)
             Click(form, "bindingNavigatorAddNew")
             Assert.Equal("Add new Link", title)
             Assert.Equal({"", "", "", ""}, shown)
-            Dim expected = {"First http://a.example 10 1", "Second http://b.example 20 2", "Third http://c.example 30 3"}
+            Dim expected = {"First http://first.example 10 1", "Second http://second.example 20 2", "Third http://third.example 30 3"}
             Assert.Equal(expected, Stored())
             Assert.Equal(expected, Listed(form))
         End Using
@@ -98,8 +103,8 @@ Public Class ManageLinksTests
     <Fact>
     Public Sub EditWritesTheSelectedRowAndReloadsTheList()
         Dim adapter = NewDatabase()
-        adapter.Insert("First", "http://a.example", 10, Nothing, Nothing, Nothing, Nothing, Nothing, 1)
-        adapter.Insert("Second", "http://b.example", 20, Nothing, Nothing, Nothing, Nothing, Nothing, 2)
+        Link(adapter, "First", 1)
+        Link(adapter, "Second", 2)
         Using form As New ManageLinks
             form.Show()
             Dim grid = Find(Of DataGridView)(form, "fJScanDB_DocumentsDataTableDataGridView")
@@ -113,8 +118,8 @@ Public Class ManageLinksTests
                      End Sub)
             Click(form, "bindingNavigatorEdit")
             Assert.Equal("Edit Link", title)
-            Assert.Equal({"Second", "http://b.example", "20", "2"}, shown)
-            Dim expected = {"Changed http://changed.example 25 0", "First http://a.example 10 1"}
+            Assert.Equal({"Second", "http://second.example", "20", "2"}, shown)
+            Dim expected = {"Changed http://changed.example 25 0", "First http://first.example 10 1"}
             Assert.Equal(expected, Stored())
             Assert.Equal(expected, Listed(form))
         End Using
@@ -123,22 +128,22 @@ Public Class ManageLinksTests
     <Fact>
     Public Sub DeleteRemovesTheSelectedRowAndReloadsTheList()
         Dim adapter = NewDatabase()
-        adapter.Insert("First", "http://a.example", 10, Nothing, Nothing, Nothing, Nothing, Nothing, 1)
-        adapter.Insert("Second", "http://b.example", 20, Nothing, Nothing, Nothing, Nothing, Nothing, 2)
+        Link(adapter, "First", 1)
+        Link(adapter, "Second", 2)
         Using form As New ManageLinks
             form.Show()
             Dim grid = Find(Of DataGridView)(form, "fJScanDB_DocumentsDataTableDataGridView")
             grid.CurrentCell = grid.Rows(0).Cells(1)
             Click(form, "bindingNavigatorDelete")
-            Assert.Equal({"Second http://b.example 20 2"}, Stored())
-            Assert.Equal({"Second http://b.example 20 2"}, Listed(form))
+            Assert.Equal({"Second http://second.example 20 2"}, Stored())
+            Assert.Equal({"Second http://second.example 20 2"}, Listed(form))
         End Using
     End Sub
 
     <Fact>
     Public Sub BackStoresNothingAndKeepsTheList()
         Dim adapter = NewDatabase()
-        adapter.Insert("First", "http://a.example", 10, Nothing, Nothing, Nothing, Nothing, Nothing, 1)
+        Link(adapter, "First", 1)
         Using form As New ManageLinks
             form.Show()
             Dim source = CType(Find(Of DataGridView)(form, "fJScanDB_DocumentsDataTableDataGridView").DataSource, BindingSource)
@@ -150,7 +155,7 @@ Public Class ManageLinksTests
             Click(form, "bindingNavigatorAddNew")
             Assert.Empty(Application.OpenForms.OfType(Of ManageLinksAddEdit)())
             Assert.Same(table, source.DataSource)
-            Assert.Equal({"First http://a.example 10 1"}, Stored())
+            Assert.Equal({"First http://first.example 10 1"}, Stored())
         End Using
     End Sub
 
@@ -181,10 +186,13 @@ Public Class ManageLinksTests
             dialog.Show()
             Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             For Each name In {"tbTime", "tbOrder"}
-                Dim taken = From key In {"7"c, "a"c, " "c, ChrW(8)}
-                            Let e = New KeyPressEventArgs(key)
-                            Select onKeyPress.Invoke(Find(Of TextBox)(dialog, name), {e}) Is Nothing AndAlso Not e.Handled
-                Assert.Equal({True, False, False, True}, taken.ToArray())
+                Dim box = Find(Of TextBox)(dialog, name)
+                Dim taken = Function(key As Char)
+                                Dim e As New KeyPressEventArgs(key)
+                                onKeyPress.Invoke(box, {e})
+                                Return Not e.Handled
+                            End Function
+                Assert.Equal({True, False, False, True}, {taken("7"c), taken("a"c), taken(" "c), taken(ChrW(8))})
             Next
         End Using
     End Sub
