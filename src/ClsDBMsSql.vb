@@ -44,6 +44,7 @@ Public Class ClsDBMsSql
             GetSingleRes = SingleRes
             rd.Close()
         Catch
+            If rd IsNot Nothing Then rd.Close()
             GetSingleRes = "ERROR"
         End Try
     End Function
@@ -54,7 +55,12 @@ Public Class ClsDBMsSql
         ' Unlike GetSingleRes, errors here reach the caller.
         Cmd.CommandText = SQL
         rd = Cmd.ExecuteReader()
-        rd.Read()
+        Try
+            rd.Read()
+        Catch
+            rd.Close()
+            Throw
+        End Try
         For i = 0 To rd.FieldCount - 1
             Try
                 SingleRes &= rd(i) & " "
@@ -74,14 +80,15 @@ Public Class ClsDBMsSql
         Cmd.CommandText = SQL
         rd = Cmd.ExecuteReader()
         Try
-            ' The loop has no normal exit. Once Read returns false, rd(0) throws and the empty
-            ' Catch ends it. Values 1, 2, 3 give "1 2 3"; no rows give "".
-            While True
-                rd.Read()
+            ' Reads to the last row; a read error closes the reader and reaches the caller.
+            ' Values 1, 2, 3 give "1 2 3"; no rows give "".
+            While rd.Read()
                 SingleRes &= rd(0) & " "
             End While
 
         Catch
+            rd.Close()
+            Throw
         End Try
         SingleRes = Trim(SingleRes)
         GetSingleCol = SingleRes
@@ -95,21 +102,18 @@ Public Class ClsDBMsSql
         Cmd.CommandText = SQL
         rd = Cmd.ExecuteReader()
         Try
-            ' Ends when the first field read after the last row throws, so no extra CrLf is added.
-            ' Rows (1,a),(2,b) give "1<tab>a<tab><CRLF>2<tab>b<tab><CRLF>".
-            While True
-                rd.Read()
+            ' Reads to the last row; a read or conversion error closes the reader and reaches the
+            ' caller. Rows (1,a),(2,b) give "1<tab>a<tab><CRLF>2<tab>b<tab><CRLF>".
+            While rd.Read()
                 For i = 0 To rd.FieldCount - 1
-                    Try
-                        SingleRes &= rd(i) & vbTab
-                    Catch
-                        Exit While
-                    End Try
+                    SingleRes &= rd(i) & vbTab
                 Next
                 SingleRes &= vbCrLf
             End While
 
         Catch
+            rd.Close()
+            Throw
         End Try
         GetTable = SingleRes
         rd.Close()
@@ -128,8 +132,7 @@ Public Class ClsDBMsSql
             Dim row As Integer
             Dim RowCaption As String
             Try
-                While True
-                    rd.Read()
+                While rd.Read()
                     RowCaption = rd(0)
                     row = DataGridView.Rows.Add()
                     For i = 0 To DataGridView.ColumnCount - 1
@@ -138,6 +141,8 @@ Public Class ClsDBMsSql
                 End While
 
             Catch
+                rd.Close()
+                Throw
             End Try
             rd.Close()
             Return True
@@ -156,8 +161,11 @@ Public Class ClsDBMsSql
         Con.Open()
         ' ExecuteNonQuery runs the select and discards its rows. It only shows that the connection
         ' and statement work.
-        Cmd.ExecuteNonQuery()
-        Con.Close()
+        Try
+            Cmd.ExecuteNonQuery()
+        Finally
+            Con.Close()
+        End Try
     End Sub
 
 End Class

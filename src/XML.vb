@@ -14,7 +14,11 @@ Module XML
         XR.XmlResolver = Nothing
         xDoc = New XmlDocument
         xDoc.XmlResolver = Nothing
-        xDoc.Load(XR)
+        Try
+            xDoc.Load(XR)
+        Finally
+            XR.Close()
+        End Try
     End Sub
     Public Function ReadNode(ByVal ND As String) As String
         xItems = xDoc.SelectNodes(ND)

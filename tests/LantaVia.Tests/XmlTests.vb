@@ -8,10 +8,14 @@ Public Class XmlTests
 
     <Fact>
     Public Sub ReadNodeReturnsTheTextOfTheFirstMatchInTheFileSetLast()
-        XML.SetXmlFile(Written("<settings><server>db1</server><port>1433</port><port>1434</port></settings>"))
+        Dim file = Written("<settings><server>db1</server><port>1433</port><port>1434</port></settings>")
+        XML.SetXmlFile(file)
         Assert.Equal("db1", XML.ReadNode("/settings/server"))
         Assert.Equal("1433", XML.ReadNode("//port"))
-        XML.SetXmlFile(Written("<settings><server>db2</server></settings>"))
+        IO.File.WriteAllText(file, "<settings>")
+        Assert.ThrowsAny(Of System.Xml.XmlException)(Sub() XML.SetXmlFile(file))
+        IO.File.WriteAllText(file, "<settings><server>db2</server></settings>")
+        XML.SetXmlFile(file)
         Assert.Equal("db2", XML.ReadNode("/settings/server"))
     End Sub
 
