@@ -86,13 +86,11 @@ Public Class ClsDBMsSql
                 SingleRes &= rd(0) & " "
             End While
 
-        Catch
+        Finally
             rd.Close()
-            Throw
         End Try
         SingleRes = Trim(SingleRes)
         GetSingleCol = SingleRes
-        rd.Close()
     End Function
 
     Public Function GetTable(ByVal SQL As String) As String
@@ -111,12 +109,10 @@ Public Class ClsDBMsSql
                 SingleRes &= vbCrLf
             End While
 
-        Catch
+        Finally
             rd.Close()
-            Throw
         End Try
         GetTable = SingleRes
-        rd.Close()
     End Function
 
 
@@ -140,11 +136,9 @@ Public Class ClsDBMsSql
                     Next
                 End While
 
-            Catch
+            Finally
                 rd.Close()
-                Throw
             End Try
-            rd.Close()
             Return True
         Catch
             Return False
