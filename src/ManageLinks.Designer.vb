@@ -26,7 +26,7 @@ Partial Class ManageLinks
         Dim DataGridViewCellStyle14 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle15 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.label1 = New System.Windows.Forms.Label()
-        Me.fJScanDB_DocumentsDataTableDataGridView = New System.Windows.Forms.DataGridView()
+        Me.ReportsDataGridView = New System.Windows.Forms.DataGridView()
         Me.IDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ReportNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ReportAddressDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -40,13 +40,13 @@ Partial Class ManageLinks
         Me.toolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.bindingNavigatorDelete = New System.Windows.Forms.ToolStripButton()
         Me.toolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
-        Me.fJScanDB_DocumentsDataTableBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.ReportsBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.ReportsTableAdapter = New LantaVia.DBDSTableAdapters.ReportsTableAdapter()
-        CType(Me.fJScanDB_DocumentsDataTableDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportsDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ReportsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DBDS, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.fJScanDB_DocumentsDataTableBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.SuspendLayout()
+        CType(Me.ReportsBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ReportsBindingNavigator.SuspendLayout()
         Me.SuspendLayout()
         '
         'label1
@@ -61,20 +61,20 @@ Partial Class ManageLinks
         Me.label1.TabIndex = 6
         Me.label1.Text = "Links"
         '
-        'fJScanDB_DocumentsDataTableDataGridView
+        'ReportsDataGridView
         '
-        Me.fJScanDB_DocumentsDataTableDataGridView.AllowUserToAddRows = False
-        Me.fJScanDB_DocumentsDataTableDataGridView.AllowUserToDeleteRows = False
-        Me.fJScanDB_DocumentsDataTableDataGridView.AllowUserToResizeRows = False
+        Me.ReportsDataGridView.AllowUserToAddRows = False
+        Me.ReportsDataGridView.AllowUserToDeleteRows = False
+        Me.ReportsDataGridView.AllowUserToResizeRows = False
         DataGridViewCellStyle14.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
         DataGridViewCellStyle14.SelectionBackColor = System.Drawing.Color.Linen
         DataGridViewCellStyle14.SelectionForeColor = System.Drawing.Color.Black
-        Me.fJScanDB_DocumentsDataTableDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle14
-        Me.fJScanDB_DocumentsDataTableDataGridView.AutoGenerateColumns = False
-        Me.fJScanDB_DocumentsDataTableDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
-        Me.fJScanDB_DocumentsDataTableDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.fJScanDB_DocumentsDataTableDataGridView.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
-        Me.fJScanDB_DocumentsDataTableDataGridView.ColumnHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.[Single]
+        Me.ReportsDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle14
+        Me.ReportsDataGridView.AutoGenerateColumns = False
+        Me.ReportsDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
+        Me.ReportsDataGridView.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.ReportsDataGridView.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.SingleHorizontal
+        Me.ReportsDataGridView.ColumnHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.[Single]
         DataGridViewCellStyle15.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle15.BackColor = System.Drawing.SystemColors.ActiveCaption
         DataGridViewCellStyle15.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
@@ -82,21 +82,21 @@ Partial Class ManageLinks
         DataGridViewCellStyle15.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle15.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle15.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.fJScanDB_DocumentsDataTableDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle15
-        Me.fJScanDB_DocumentsDataTableDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.fJScanDB_DocumentsDataTableDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.ReportNameDataGridViewTextBoxColumn, Me.ReportAddressDataGridViewTextBoxColumn, Me.ReportShowIntervalDataGridViewTextBoxColumn, Me.OrderDataGridViewTextBoxColumn})
-        Me.fJScanDB_DocumentsDataTableDataGridView.DataSource = Me.ReportsBindingSource
-        Me.fJScanDB_DocumentsDataTableDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.fJScanDB_DocumentsDataTableDataGridView.Location = New System.Drawing.Point(0, 95)
-        Me.fJScanDB_DocumentsDataTableDataGridView.MultiSelect = False
-        Me.fJScanDB_DocumentsDataTableDataGridView.Name = "fJScanDB_DocumentsDataTableDataGridView"
-        Me.fJScanDB_DocumentsDataTableDataGridView.RowHeadersVisible = False
-        Me.fJScanDB_DocumentsDataTableDataGridView.RowTemplate.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.Linen
-        Me.fJScanDB_DocumentsDataTableDataGridView.RowTemplate.DefaultCellStyle.SelectionForeColor = System.Drawing.Color.Black
-        Me.fJScanDB_DocumentsDataTableDataGridView.RowTemplate.ReadOnly = True
-        Me.fJScanDB_DocumentsDataTableDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.fJScanDB_DocumentsDataTableDataGridView.Size = New System.Drawing.Size(785, 409)
-        Me.fJScanDB_DocumentsDataTableDataGridView.TabIndex = 19
+        Me.ReportsDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle15
+        Me.ReportsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.ReportsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDDataGridViewTextBoxColumn, Me.ReportNameDataGridViewTextBoxColumn, Me.ReportAddressDataGridViewTextBoxColumn, Me.ReportShowIntervalDataGridViewTextBoxColumn, Me.OrderDataGridViewTextBoxColumn})
+        Me.ReportsDataGridView.DataSource = Me.ReportsBindingSource
+        Me.ReportsDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ReportsDataGridView.Location = New System.Drawing.Point(0, 95)
+        Me.ReportsDataGridView.MultiSelect = False
+        Me.ReportsDataGridView.Name = "ReportsDataGridView"
+        Me.ReportsDataGridView.RowHeadersVisible = False
+        Me.ReportsDataGridView.RowTemplate.DefaultCellStyle.SelectionBackColor = System.Drawing.Color.Linen
+        Me.ReportsDataGridView.RowTemplate.DefaultCellStyle.SelectionForeColor = System.Drawing.Color.Black
+        Me.ReportsDataGridView.RowTemplate.ReadOnly = True
+        Me.ReportsDataGridView.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.ReportsDataGridView.Size = New System.Drawing.Size(785, 409)
+        Me.ReportsDataGridView.TabIndex = 19
         '
         'IDDataGridViewTextBoxColumn
         '
@@ -186,24 +186,24 @@ Partial Class ManageLinks
         Me.toolStripSeparator2.Name = "toolStripSeparator2"
         Me.toolStripSeparator2.Size = New System.Drawing.Size(6, 65)
         '
-        'fJScanDB_DocumentsDataTableBindingNavigator
+        'ReportsBindingNavigator
         '
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.AddNewItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.AutoSize = False
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.CountItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.DeleteItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.ImageScalingSize = New System.Drawing.Size(48, 48)
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.bindingNavigatorAddNew, Me.toolStripSeparator1, Me.bindingNavigatorEdit, Me.toolStripSeparator3, Me.bindingNavigatorDelete, Me.toolStripSeparator2})
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.Location = New System.Drawing.Point(0, 30)
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.MoveFirstItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.MoveLastItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.MoveNextItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.MovePreviousItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.Name = "fJScanDB_DocumentsDataTableBindingNavigator"
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.PositionItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.Size = New System.Drawing.Size(785, 65)
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.TabIndex = 18
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.Text = "bindingNavigator1"
+        Me.ReportsBindingNavigator.AddNewItem = Nothing
+        Me.ReportsBindingNavigator.AutoSize = False
+        Me.ReportsBindingNavigator.CountItem = Nothing
+        Me.ReportsBindingNavigator.DeleteItem = Nothing
+        Me.ReportsBindingNavigator.ImageScalingSize = New System.Drawing.Size(48, 48)
+        Me.ReportsBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.bindingNavigatorAddNew, Me.toolStripSeparator1, Me.bindingNavigatorEdit, Me.toolStripSeparator3, Me.bindingNavigatorDelete, Me.toolStripSeparator2})
+        Me.ReportsBindingNavigator.Location = New System.Drawing.Point(0, 30)
+        Me.ReportsBindingNavigator.MoveFirstItem = Nothing
+        Me.ReportsBindingNavigator.MoveLastItem = Nothing
+        Me.ReportsBindingNavigator.MoveNextItem = Nothing
+        Me.ReportsBindingNavigator.MovePreviousItem = Nothing
+        Me.ReportsBindingNavigator.Name = "ReportsBindingNavigator"
+        Me.ReportsBindingNavigator.PositionItem = Nothing
+        Me.ReportsBindingNavigator.Size = New System.Drawing.Size(785, 65)
+        Me.ReportsBindingNavigator.TabIndex = 18
+        Me.ReportsBindingNavigator.Text = "bindingNavigator1"
         '
         'ReportsTableAdapter
         '
@@ -214,8 +214,8 @@ Partial Class ManageLinks
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(785, 504)
-        Me.Controls.Add(Me.fJScanDB_DocumentsDataTableDataGridView)
-        Me.Controls.Add(Me.fJScanDB_DocumentsDataTableBindingNavigator)
+        Me.Controls.Add(Me.ReportsDataGridView)
+        Me.Controls.Add(Me.ReportsBindingNavigator)
         Me.Controls.Add(Me.label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.MaximizeBox = False
@@ -223,24 +223,24 @@ Partial Class ManageLinks
         Me.Name = "ManageLinks"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "Manage Links"
-        CType(Me.fJScanDB_DocumentsDataTableDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportsDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ReportsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DBDS, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.fJScanDB_DocumentsDataTableBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.ResumeLayout(False)
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.PerformLayout()
+        CType(Me.ReportsBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ReportsBindingNavigator.ResumeLayout(False)
+        Me.ReportsBindingNavigator.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
     Private WithEvents label1 As System.Windows.Forms.Label
-    Private WithEvents fJScanDB_DocumentsDataTableDataGridView As System.Windows.Forms.DataGridView
+    Private WithEvents ReportsDataGridView As System.Windows.Forms.DataGridView
     Private WithEvents bindingNavigatorAddNew As System.Windows.Forms.ToolStripButton
     Private WithEvents toolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Private WithEvents bindingNavigatorEdit As System.Windows.Forms.ToolStripButton
     Private WithEvents toolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Private WithEvents bindingNavigatorDelete As System.Windows.Forms.ToolStripButton
     Private WithEvents toolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Private WithEvents fJScanDB_DocumentsDataTableBindingNavigator As System.Windows.Forms.BindingNavigator
+    Private WithEvents ReportsBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents DBDS As LantaVia.DBDS
     Friend WithEvents ReportsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ReportsTableAdapter As LantaVia.DBDSTableAdapters.ReportsTableAdapter

@@ -6,7 +6,7 @@ Public Class ManageLinks
         ' Each call replaces the grid's data with a freshly read table, so the list shows the
         ' database as it stands after every add, edit or delete.
         Me.ReportsBindingSource.DataSource = srce1
-        fJScanDB_DocumentsDataTableDataGridView.Invalidate()
+        ReportsDataGridView.Invalidate()
     End Sub
 
     Private Sub bindingNavigatorAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bindingNavigatorAddNew.Click
@@ -23,12 +23,12 @@ Public Class ManageLinks
     Private Sub bindingNavigatorEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bindingNavigatorEdit.Click
         ' Position is -1 when the list is empty. Current would then be Nothing, and rowView.Row
         ' below would throw.
-        If fJScanDB_DocumentsDataTableDataGridView.BindingContext(fJScanDB_DocumentsDataTableDataGridView.DataSource).Position = -1 Then
+        If ReportsDataGridView.BindingContext(ReportsDataGridView.DataSource).Position = -1 Then
             Exit Sub
         End If
 
 
-        Dim rowView As DataRowView = CType(fJScanDB_DocumentsDataTableDataGridView.BindingContext(fJScanDB_DocumentsDataTableDataGridView.DataSource).Current, DataRowView)
+        Dim rowView As DataRowView = CType(ReportsDataGridView.BindingContext(ReportsDataGridView.DataSource).Current, DataRowView)
         Dim row As DBDS.ReportsRow = DirectCast(rowView.Row, DBDS.ReportsRow)
         Dim frm As ManageLinksAddEdit = New ManageLinksAddEdit()
         frm.pageTitle = "Edit Link"
@@ -41,11 +41,11 @@ Public Class ManageLinks
 
     Private Sub bindingNavigatorDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bindingNavigatorDelete.Click
 
-        If fJScanDB_DocumentsDataTableDataGridView.BindingContext(fJScanDB_DocumentsDataTableDataGridView.DataSource).Position = -1 Then
+        If ReportsDataGridView.BindingContext(ReportsDataGridView.DataSource).Position = -1 Then
             Exit Sub
         End If
 
-        Dim rowView As DataRowView = CType(fJScanDB_DocumentsDataTableDataGridView.BindingContext(fJScanDB_DocumentsDataTableDataGridView.DataSource).Current, DataRowView)
+        Dim rowView As DataRowView = CType(ReportsDataGridView.BindingContext(ReportsDataGridView.DataSource).Current, DataRowView)
         Dim row As DBDS.ReportsRow = DirectCast(rowView.Row, DBDS.ReportsRow)
         Dim srce As New DBDSTableAdapters.ReportsTableAdapter()
         ' This deletes by ID in the database, not in the bound table, so the reload below is what

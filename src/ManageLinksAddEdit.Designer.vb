@@ -24,7 +24,7 @@ Partial Class ManageLinksAddEdit
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Me.lblMain = New System.Windows.Forms.Label
-        Me.fJScanDB_DocumentsDataTableBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.ReportsBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.toolStripButton1 = New System.Windows.Forms.ToolStripButton
         Me.toolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.bindingNavigatorAddNewItemSave = New System.Windows.Forms.ToolStripButton
@@ -38,8 +38,8 @@ Partial Class ManageLinksAddEdit
         Me.tbName = New System.Windows.Forms.TextBox
         Me.label2 = New System.Windows.Forms.Label
         Me.ErrorProvider1 = New System.Windows.Forms.ErrorProvider(Me.components)
-        CType(Me.fJScanDB_DocumentsDataTableBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.SuspendLayout()
+        CType(Me.ReportsBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.ReportsBindingNavigator.SuspendLayout()
         Me.groupBox1.SuspendLayout()
         CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -56,24 +56,24 @@ Partial Class ManageLinksAddEdit
         Me.lblMain.TabIndex = 7
         Me.lblMain.Text = "Add/Edit Link"
         '
-        'fJScanDB_DocumentsDataTableBindingNavigator
+        'ReportsBindingNavigator
         '
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.AddNewItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.AutoSize = False
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.CountItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.DeleteItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.ImageScalingSize = New System.Drawing.Size(48, 48)
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.toolStripButton1, Me.toolStripSeparator2, Me.bindingNavigatorAddNewItemSave})
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.Location = New System.Drawing.Point(0, 30)
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.MoveFirstItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.MoveLastItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.MoveNextItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.MovePreviousItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.Name = "fJScanDB_DocumentsDataTableBindingNavigator"
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.PositionItem = Nothing
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.Size = New System.Drawing.Size(785, 65)
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.TabIndex = 8
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.Text = "bindingNavigator1"
+        Me.ReportsBindingNavigator.AddNewItem = Nothing
+        Me.ReportsBindingNavigator.AutoSize = False
+        Me.ReportsBindingNavigator.CountItem = Nothing
+        Me.ReportsBindingNavigator.DeleteItem = Nothing
+        Me.ReportsBindingNavigator.ImageScalingSize = New System.Drawing.Size(48, 48)
+        Me.ReportsBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.toolStripButton1, Me.toolStripSeparator2, Me.bindingNavigatorAddNewItemSave})
+        Me.ReportsBindingNavigator.Location = New System.Drawing.Point(0, 30)
+        Me.ReportsBindingNavigator.MoveFirstItem = Nothing
+        Me.ReportsBindingNavigator.MoveLastItem = Nothing
+        Me.ReportsBindingNavigator.MoveNextItem = Nothing
+        Me.ReportsBindingNavigator.MovePreviousItem = Nothing
+        Me.ReportsBindingNavigator.Name = "ReportsBindingNavigator"
+        Me.ReportsBindingNavigator.PositionItem = Nothing
+        Me.ReportsBindingNavigator.Size = New System.Drawing.Size(785, 65)
+        Me.ReportsBindingNavigator.TabIndex = 8
+        Me.ReportsBindingNavigator.Text = "bindingNavigator1"
         '
         'toolStripButton1
         '
@@ -189,7 +189,7 @@ Partial Class ManageLinksAddEdit
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(785, 504)
         Me.Controls.Add(Me.groupBox1)
-        Me.Controls.Add(Me.fJScanDB_DocumentsDataTableBindingNavigator)
+        Me.Controls.Add(Me.ReportsBindingNavigator)
         Me.Controls.Add(Me.lblMain)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.MaximizeBox = False
@@ -197,9 +197,9 @@ Partial Class ManageLinksAddEdit
         Me.Name = "ManageLinksAddEdit"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "ManageLinksAddEdit"
-        CType(Me.fJScanDB_DocumentsDataTableBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.ResumeLayout(False)
-        Me.fJScanDB_DocumentsDataTableBindingNavigator.PerformLayout()
+        CType(Me.ReportsBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ReportsBindingNavigator.ResumeLayout(False)
+        Me.ReportsBindingNavigator.PerformLayout()
         Me.groupBox1.ResumeLayout(False)
         Me.groupBox1.PerformLayout()
         CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -207,7 +207,7 @@ Partial Class ManageLinksAddEdit
 
     End Sub
     Private WithEvents lblMain As System.Windows.Forms.Label
-    Private WithEvents fJScanDB_DocumentsDataTableBindingNavigator As System.Windows.Forms.BindingNavigator
+    Private WithEvents ReportsBindingNavigator As System.Windows.Forms.BindingNavigator
     Private WithEvents toolStripButton1 As System.Windows.Forms.ToolStripButton
     Private WithEvents toolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Private WithEvents bindingNavigatorAddNewItemSave As System.Windows.Forms.ToolStripButton

@@ -28,7 +28,7 @@ Public Class ManageLinksTests
     End Function
 
     Private Shared Function Listed(form As ManageLinks) As String()
-        Return (From row As DataGridViewRow In Find(Of DataGridView)(form, "fJScanDB_DocumentsDataTableDataGridView").Rows
+        Return (From row As DataGridViewRow In Find(Of DataGridView)(form, "ReportsDataGridView").Rows
                 Select $"{row.Cells(1).Value} {row.Cells(2).Value} {row.Cells(3).Value} {row.Cells(4).Value}").ToArray()
     End Function
 
@@ -38,7 +38,7 @@ Public Class ManageLinksTests
 
     ''' <summary>Clicks a button of the form's tool strip, as a user would.</summary>
     Private Shared Sub Click(form As Form, button As String)
-        Find(Of ToolStrip)(form, "fJScanDB_DocumentsDataTableBindingNavigator").Items(button).PerformClick()
+        Find(Of ToolStrip)(form, "ReportsBindingNavigator").Items(button).PerformClick()
     End Sub
 
     ''' <summary>Runs the given steps in the Add/Edit dialog once the next click has shown it.</summary>
@@ -107,7 +107,7 @@ Public Class ManageLinksTests
         Link(adapter, "Second", 2)
         Using form As New ManageLinks
             form.Show()
-            Dim grid = Find(Of DataGridView)(form, "fJScanDB_DocumentsDataTableDataGridView")
+            Dim grid = Find(Of DataGridView)(form, "ReportsDataGridView")
             grid.CurrentCell = grid.Rows(1).Cells(1)
             Dim title As String = Nothing, shown As String() = Nothing
             InDialog(Sub(dialog)
@@ -132,7 +132,7 @@ Public Class ManageLinksTests
         Link(adapter, "Second", 2)
         Using form As New ManageLinks
             form.Show()
-            Dim grid = Find(Of DataGridView)(form, "fJScanDB_DocumentsDataTableDataGridView")
+            Dim grid = Find(Of DataGridView)(form, "ReportsDataGridView")
             grid.CurrentCell = grid.Rows(0).Cells(1)
             Click(form, "bindingNavigatorDelete")
             Assert.Equal({"Second http://second.example 20 2"}, Stored())
@@ -146,7 +146,7 @@ Public Class ManageLinksTests
         Link(adapter, "First", 1)
         Using form As New ManageLinks
             form.Show()
-            Dim source = CType(Find(Of DataGridView)(form, "fJScanDB_DocumentsDataTableDataGridView").DataSource, BindingSource)
+            Dim source = CType(Find(Of DataGridView)(form, "ReportsDataGridView").DataSource, BindingSource)
             Dim table = source.DataSource
             InDialog(Sub(dialog)
                          Fill(dialog, "Changed", "http://changed.example", "25", "5")
