@@ -25,7 +25,7 @@ Partial Class ManageLinksAddEdit
         Me.components = New System.ComponentModel.Container
         Me.lblMain = New System.Windows.Forms.Label
         Me.ReportsBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
-        Me.toolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.bindingNavigatorBack = New System.Windows.Forms.ToolStripButton
         Me.toolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.bindingNavigatorAddNewItemSave = New System.Windows.Forms.ToolStripButton
         Me.groupBox1 = New System.Windows.Forms.GroupBox
@@ -63,7 +63,7 @@ Partial Class ManageLinksAddEdit
         Me.ReportsBindingNavigator.CountItem = Nothing
         Me.ReportsBindingNavigator.DeleteItem = Nothing
         Me.ReportsBindingNavigator.ImageScalingSize = New System.Drawing.Size(48, 48)
-        Me.ReportsBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.toolStripButton1, Me.toolStripSeparator2, Me.bindingNavigatorAddNewItemSave})
+        Me.ReportsBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.bindingNavigatorBack, Me.toolStripSeparator2, Me.bindingNavigatorAddNewItemSave})
         Me.ReportsBindingNavigator.Location = New System.Drawing.Point(0, 30)
         Me.ReportsBindingNavigator.MoveFirstItem = Nothing
         Me.ReportsBindingNavigator.MoveLastItem = Nothing
@@ -75,13 +75,13 @@ Partial Class ManageLinksAddEdit
         Me.ReportsBindingNavigator.TabIndex = 8
         Me.ReportsBindingNavigator.Text = "bindingNavigator1"
         '
-        'toolStripButton1
+        'bindingNavigatorBack
         '
-        Me.toolStripButton1.Image = My.Resources.Resources.Actions_undo_icon
-        Me.toolStripButton1.Name = "toolStripButton1"
-        Me.toolStripButton1.Size = New System.Drawing.Size(52, 62)
-        Me.toolStripButton1.Text = "Back"
-        Me.toolStripButton1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.bindingNavigatorBack.Image = My.Resources.Resources.Actions_undo_icon
+        Me.bindingNavigatorBack.Name = "bindingNavigatorBack"
+        Me.bindingNavigatorBack.Size = New System.Drawing.Size(52, 62)
+        Me.bindingNavigatorBack.Text = "Back"
+        Me.bindingNavigatorBack.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
         'toolStripSeparator2
         '
@@ -208,7 +208,7 @@ Partial Class ManageLinksAddEdit
     End Sub
     Private WithEvents lblMain As System.Windows.Forms.Label
     Private WithEvents ReportsBindingNavigator As System.Windows.Forms.BindingNavigator
-    Private WithEvents toolStripButton1 As System.Windows.Forms.ToolStripButton
+    Private WithEvents bindingNavigatorBack As System.Windows.Forms.ToolStripButton
     Private WithEvents toolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Private WithEvents bindingNavigatorAddNewItemSave As System.Windows.Forms.ToolStripButton
     Private WithEvents groupBox1 As System.Windows.Forms.GroupBox

@@ -2,7 +2,7 @@ Public Class ManageLinksAddEdit
     Public pageTitle As String
     Public dataRow As DBDS.ReportsRow
     Public returnValue As Boolean
-    Private Sub toolStripButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles toolStripButton1.Click
+    Private Sub bindingNavigatorBack_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bindingNavigatorBack.Click
         returnValue = False
         Me.Close()
     End Sub

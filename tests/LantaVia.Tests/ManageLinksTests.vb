@@ -150,7 +150,7 @@ Public Class ManageLinksTests
             Dim table = source.DataSource
             InDialog(Sub(dialog)
                          Fill(dialog, "Changed", "http://changed.example", "25", "5")
-                         Click(dialog, "toolStripButton1")
+                         Click(dialog, "bindingNavigatorBack")
                      End Sub)
             Click(form, "bindingNavigatorAddNew")
             Assert.Empty(Application.OpenForms.OfType(Of ManageLinksAddEdit)())
