@@ -2,10 +2,9 @@ Public Class ManageLinks
 
     Private Sub ManageLinks_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim srce As New DBDSTableAdapters.ReportsTableAdapter()
-        Dim srce1 As DBDS.ReportsDataTable = srce.GetAllReportsData()
         ' Each call replaces the grid's data with a freshly read table, so the list shows the
         ' database as it stands after every add, edit or delete.
-        Me.ReportsBindingSource.DataSource = srce1
+        Me.ReportsBindingSource.DataSource = srce.GetAllReportsData()
         ReportsDataGridView.Invalidate()
     End Sub
 
